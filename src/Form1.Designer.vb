@@ -83,7 +83,7 @@ Partial Class Form1
         Me.Button2.Font = New System.Drawing.Font("Microsoft JhengHei UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
         Me.Button2.Location = New System.Drawing.Point(564, 314)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(111, 34)
+        Me.Button2.Size = New System.Drawing.Size(111, 38)
         Me.Button2.TabIndex = 6
         Me.Button2.Text = "重新輸入"
         Me.Button2.UseVisualStyleBackColor = False
@@ -153,7 +153,7 @@ Partial Class Form1
         Me.Button4.Font = New System.Drawing.Font("Microsoft JhengHei UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
         Me.Button4.Location = New System.Drawing.Point(564, 259)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(111, 34)
+        Me.Button4.Size = New System.Drawing.Size(111, 38)
         Me.Button4.TabIndex = 67
         Me.Button4.Text = "4   計    算"
         Me.Button4.UseVisualStyleBackColor = False
