@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' One test a job of Form1, run on the form as the program builds it.
 Public Class Form1Tests
     Implements IDisposable
@@ -20,7 +18,7 @@ Public Class Form1Tests
                 For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Not TypeOf box Is Form1 Then
                         ' msgbox_text holds the message in Mono's MessageBox form.
-                        message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                        message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                         box.Close()
                     End If
                 Next
@@ -41,11 +39,19 @@ Public Class Form1Tests
         Return form
     End Function
 
-    Private Shared Function Compute(shape As Integer, condition As Integer, values As Action(Of Form1)) As Form1
+    ' Checks the shape and condition rows, fills the size boxes with length (and across) and
+    ' both known-condition boxes with known, then presses Button4.
+    Private Shared Function Compute(shape As Integer, condition As Integer, length As String, across As String, known As String) As Form1
         Dim form = Shown()
         CheckRow(form.CheckedListBox1, shape)
         CheckRow(form.CheckedListBox2, condition)
-        values(form)
+        form.Radius.Text = length
+        form.EllipseL.Text = length
+        form.RectangleL.Text = length
+        form.EllipseS.Text = across
+        form.RectangleW.Text = across
+        form.HeightH.Text = known
+        form.SpecjficG.Text = known
         form.Button4.PerformClick()
         Return form
     End Function
@@ -99,28 +105,19 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SpecificGravityGivesHighestStableHeight()
-        Dim form = Compute(0, 1, Sub(f)
-                                     f.Radius.Text = "1"
-                                     f.SpecjficG.Text = "0.5"
-                                 End Sub)
+        Dim form = Compute(0, 1, "1", "", "0.5")
         Assert.Equal("1.41", form.SafeHeightH.Text)
     End Sub
 
     <Fact>
     Public Sub HeightGivesLeastStableSpecificGravity()
-        Dim form = Compute(0, 0, Sub(f)
-                                     f.Radius.Text = "1"
-                                     f.HeightH.Text = "2"
-                                 End Sub)
+        Dim form = Compute(0, 0, "1", "", "2")
         Assert.Equal("0.85", form.SafeSpecjficG.Text)
     End Sub
 
     <Fact>
     Public Sub ReEnterHidesAndClearsTheBoxesAndUnchecksBothLists()
-        Dim form = Compute(0, 1, Sub(f)
-                                     f.Radius.Text = "1"
-                                     f.SpecjficG.Text = "0.5"
-                                 End Sub)
+        Dim form = Compute(0, 1, "1", "", "0.5")
         form.Button2.PerformClick()
         Assert.Equal(0, form.CheckedListBox1.CheckedItems.Count + form.CheckedListBox2.CheckedItems.Count)
         Assert.False(form.Radius.Visible OrElse form.Label8.Visible OrElse form.SpecjficG.Visible OrElse form.Label31.Visible OrElse form.SafeHeightH.Visible OrElse form.Label6.Visible)
@@ -137,14 +134,7 @@ Public Class Form1Tests
     <InlineData(2, 1, "4", "2", "0.5", "1.63")>
     <InlineData(2, 0, "4", "2", "2", "0.79")>
     Public Sub EllipseAndRectangleUseTheirOwnAreaAndMoment(shape As Integer, condition As Integer, length As String, across As String, known As String, expected As String)
-        Dim form = Compute(shape, condition, Sub(f)
-                                                 f.EllipseL.Text = length
-                                                 f.EllipseS.Text = across
-                                                 f.RectangleL.Text = length
-                                                 f.RectangleW.Text = across
-                                                 f.HeightH.Text = known
-                                                 f.SpecjficG.Text = known
-                                             End Sub)
+        Dim form = Compute(shape, condition, length, across, known)
         Assert.Equal(expected, If(condition = 1, form.SafeHeightH.Text, form.SafeSpecjficG.Text))
     End Sub
 
