@@ -137,8 +137,8 @@ Public Class Form1
         SpecjficG.Text = ""
         SafeSpecjficG.Text = ""
         SafeHeightH.Text = ""
-        ' After a reset these boxes hold a single space, so Double.Parse fails until the user
-        ' types a new value.
+        ' After a reset these boxes hold a single space, so 計算 reports invalid input until the
+        ' user types a new value.
         SpecjficG.Text = " "
         Radius.Text = " "
         RectangleL.Text = " "
@@ -186,74 +186,78 @@ Public Class Form1
             S3 = CheckedListBox2.CheckedItems(i).ToString
         Next i
 
-        If S3 = "Ciylinder Specific Gravity" Then
-            ' Double.Parse follows the current culture. It throws FormatException on empty or
-            ' non-numeric text.
-            G = Double.Parse(SpecjficG.Text)
+        Try
+            If S3 = "Ciylinder Specific Gravity" Then
+                ' Double.Parse follows the current culture. It throws FormatException on empty or
+                ' non-numeric text, which the Catch below reports.
+                G = Double.Parse(SpecjficG.Text)
 
 
-            If S2 = "Circle" Then
-                h = Double.Parse(Radius.Text)
-                A = Pi * h * h
-                I0 = Pi * h ^ 4 / 4
-            End If
-            If S2 = "Ellipse" Then
-                B = Double.Parse(EllipseL.Text)
-                L = Double.Parse(EllipseS.Text)
-                A = Pi * L * B
-                ' The inputs are semi-axes, since the area is π·L·B. The cube is on the short
-                ' value, so the moment is about the long axis.
-                I0 = Pi * B * L ^ 3 / 4
-            End If
-            If S2 = "Rectangle" Then
-                L = Double.Parse(RectangleL.Text)
-                B = Double.Parse(RectangleW.Text)
-                A = L * B
-                Dim C As Double = B / 2
-                ' The cube is on the width, so the width is the side that runs across the tipping
-                ' axis.
-                I0 = L * B ^ 3 / 12
-            End If
+                If S2 = "Circle" Then
+                    h = Double.Parse(Radius.Text)
+                    A = Pi * h * h
+                    I0 = Pi * h ^ 4 / 4
+                End If
+                If S2 = "Ellipse" Then
+                    B = Double.Parse(EllipseL.Text)
+                    L = Double.Parse(EllipseS.Text)
+                    A = Pi * L * B
+                    ' The inputs are semi-axes, since the area is π·L·B. The cube is on the short
+                    ' value, so the moment is about the long axis.
+                    I0 = Pi * B * L ^ 3 / 4
+                End If
+                If S2 = "Rectangle" Then
+                    L = Double.Parse(RectangleL.Text)
+                    B = Double.Parse(RectangleW.Text)
+                    A = L * B
+                    Dim C As Double = B / 2
+                    ' The cube is on the width, so the width is the side that runs across the tipping
+                    ' axis.
+                    I0 = L * B ^ 3 / 12
+                End If
 
-            ' Stability requires BM = I0/(A·G·H) ≥ KG − KB = H(1−G)/2, which gives H² ≤
-            ' 2·I0/(A·G·(1−G)). Example: a circle with R = 1 and G = 0.5 gives H = √2, shown as
-            ' 1.41. G must lie strictly between 0 and 1: G = 0 or 1 divides by zero, and G > 1
-            ' takes the root of a negative number, giving NaN.
-            HH = Math.Sqrt(2 * I0 / G / (1 - G) / A)
+                ' Stability requires BM = I0/(A·G·H) ≥ KG − KB = H(1−G)/2, which gives H² ≤
+                ' 2·I0/(A·G·(1−G)). Example: a circle with R = 1 and G = 0.5 gives H = √2, shown as
+                ' 1.41. G must lie strictly between 0 and 1: G = 0 or 1 divides by zero, and G > 1
+                ' takes the root of a negative number, giving NaN.
+                HH = Math.Sqrt(2 * I0 / G / (1 - G) / A)
 
-            SafeHeightH.Text = HH.ToString("f2")
-        End If
-
-        If S3 = "Ciylinder Height" Then
-            HH = Double.Parse(HeightH.Text)
-
-
-            If S2 = "Circle" Then
-                h = Double.Parse(Radius.Text)
-                A = Pi * h * h
-                I0 = Pi * h ^ 4 / 4
-            End If
-            If S2 = "Ellipse" Then
-                B = Double.Parse(EllipseL.Text)
-                L = Double.Parse(EllipseS.Text)
-                A = Pi * L * B
-                I0 = Pi * B * L ^ 3 / 4
-            End If
-            If S2 = "Rectangle" Then
-                L = Double.Parse(RectangleL.Text)
-                B = Double.Parse(RectangleW.Text)
-                A = L * B
-                Dim C As Double = B / 2
-                I0 = L * B ^ 3 / 12
+                SafeHeightH.Text = HH.ToString("f2")
             End If
 
-            ' This is the larger root of G² − G + 2·I0/(A·H²) = 0. Example: a circle with R = 1
-            ' and H = 2 gives (1 + √0.5)/2 = 0.85. When 8·I0/(H²·A) > 1 there is no real root,
-            ' every G satisfies the condition, and the result is NaN.
-            G = (1 + Math.Sqrt(1 - (8 * I0 / (HH * HH * A)))) / 2
+            If S3 = "Ciylinder Height" Then
+                HH = Double.Parse(HeightH.Text)
 
-            SafeSpecjficG.Text = G.ToString("f2")
-        End If
+
+                If S2 = "Circle" Then
+                    h = Double.Parse(Radius.Text)
+                    A = Pi * h * h
+                    I0 = Pi * h ^ 4 / 4
+                End If
+                If S2 = "Ellipse" Then
+                    B = Double.Parse(EllipseL.Text)
+                    L = Double.Parse(EllipseS.Text)
+                    A = Pi * L * B
+                    I0 = Pi * B * L ^ 3 / 4
+                End If
+                If S2 = "Rectangle" Then
+                    L = Double.Parse(RectangleL.Text)
+                    B = Double.Parse(RectangleW.Text)
+                    A = L * B
+                    Dim C As Double = B / 2
+                    I0 = L * B ^ 3 / 12
+                End If
+
+                ' This is the larger root of G² − G + 2·I0/(A·H²) = 0. Example: a circle with R = 1
+                ' and H = 2 gives (1 + √0.5)/2 = 0.85. When 8·I0/(H²·A) > 1 there is no real root,
+                ' every G satisfies the condition, and the result is NaN.
+                G = (1 + Math.Sqrt(1 - (8 * I0 / (HH * HH * A)))) / 2
+
+                SafeSpecjficG.Text = G.ToString("f2")
+            End If
+        Catch ex As FormatException
+            MessageBox.Show("輸入錯誤 : 請輸入數值")
+        End Try
 
     End Sub
 

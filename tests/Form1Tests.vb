@@ -8,9 +8,9 @@ Public Class Form1Tests
         Next
     End Sub
 
-    ' Checks row index of list as a user does (check, then select) and returns the text of the
-    ' message box that the handler shows, closing it from a timer; Nothing when none is shown.
-    Private Shared Function CheckRow(list As CheckedListBox, index As Integer, Optional check As Boolean = True) As String
+    ' Runs action and returns the text of the message box that it shows, closing it from a
+    ' timer; Nothing when none is shown.
+    Private Shared Function MessageOf(action As Action) As String
         Dim message As String = Nothing
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick,
@@ -25,12 +25,19 @@ Public Class Form1Tests
             End Sub
         closer.Start()
         Try
-            list.SetItemChecked(index, check)
-            list.SelectedIndex = index
+            action()
         Finally
             closer.Stop()
         End Try
         Return message
+    End Function
+
+    ' Checks row index of list as a user does (check, then select) and returns the message shown.
+    Private Shared Function CheckRow(list As CheckedListBox, index As Integer, Optional check As Boolean = True) As String
+        Return MessageOf(Sub()
+                             list.SetItemChecked(index, check)
+                             list.SelectedIndex = index
+                         End Sub)
     End Function
 
     Private Shared Function Shown() As Form1
@@ -139,12 +146,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyBoxThrowsAndWritesNoResult()
+    Public Sub EmptyBoxReportsInvalidInputAndWritesNoResult()
         Dim form = Shown()
         CheckRow(form.CheckedListBox1, 0)
         CheckRow(form.CheckedListBox2, 1)
         form.SpecjficG.Text = "0.5"
-        Assert.Throws(Of FormatException)(Sub() form.Button4.PerformClick())
+        Assert.Equal("輸入錯誤 : 請輸入數值", MessageOf(Sub() form.Button4.PerformClick()))
         Assert.Equal("", form.SafeHeightH.Text)
     End Sub
 End Class
