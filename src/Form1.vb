@@ -69,8 +69,10 @@ Public Class Form1
             End If
             fileText = "jpg/" & S2 & ".jpg"
             ' This relative path resolves against the working directory. A missing file throws an
-            ' exception here.
+            ' exception here. The image it replaces is disposed, which releases its file.
+            Dim oldImage As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(fileText)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             S1 = "選定 : " & S1
             MessageBox.Show(S1)
             If S2 = "Circle" Then
