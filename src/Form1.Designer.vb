@@ -30,7 +30,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.HeightH = New System.Windows.Forms.TextBox()
-        Me.SpecjficG = New System.Windows.Forms.TextBox()
+        Me.SpecificG = New System.Windows.Forms.TextBox()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -38,7 +38,7 @@ Partial Class Form1
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.CheckedListBox2 = New System.Windows.Forms.CheckedListBox()
-        Me.SafeSpecjficG = New System.Windows.Forms.TextBox()
+        Me.SafeSpecificG = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.SafeHeightH = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -128,14 +128,14 @@ Partial Class Form1
         Me.HeightH.TabIndex = 20
         Me.HeightH.Visible = False
         '
-        'SpecjficG
+        'SpecificG
         '
-        Me.SpecjficG.BackColor = System.Drawing.SystemColors.Info
-        Me.SpecjficG.Location = New System.Drawing.Point(681, 92)
-        Me.SpecjficG.Name = "SpecjficG"
-        Me.SpecjficG.Size = New System.Drawing.Size(61, 30)
-        Me.SpecjficG.TabIndex = 63
-        Me.SpecjficG.Visible = False
+        Me.SpecificG.BackColor = System.Drawing.SystemColors.Info
+        Me.SpecificG.Location = New System.Drawing.Point(681, 92)
+        Me.SpecificG.Name = "SpecificG"
+        Me.SpecificG.Size = New System.Drawing.Size(61, 30)
+        Me.SpecificG.TabIndex = 63
+        Me.SpecificG.Visible = False
         '
         'Label31
         '
@@ -205,14 +205,14 @@ Partial Class Form1
         Me.CheckedListBox2.Size = New System.Drawing.Size(248, 58)
         Me.CheckedListBox2.TabIndex = 138
         '
-        'SafeSpecjficG
+        'SafeSpecificG
         '
-        Me.SafeSpecjficG.BackColor = System.Drawing.SystemColors.Window
-        Me.SafeSpecjficG.Location = New System.Drawing.Point(681, 197)
-        Me.SafeSpecjficG.Name = "SafeSpecjficG"
-        Me.SafeSpecjficG.Size = New System.Drawing.Size(61, 30)
-        Me.SafeSpecjficG.TabIndex = 142
-        Me.SafeSpecjficG.Visible = False
+        Me.SafeSpecificG.BackColor = System.Drawing.SystemColors.Window
+        Me.SafeSpecificG.Location = New System.Drawing.Point(681, 197)
+        Me.SafeSpecificG.Name = "SafeSpecificG"
+        Me.SafeSpecificG.Size = New System.Drawing.Size(61, 30)
+        Me.SafeSpecificG.TabIndex = 142
+        Me.SafeSpecificG.Visible = False
         '
         'Label5
         '
@@ -364,7 +364,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Radius)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.SafeSpecjficG)
+        Me.Controls.Add(Me.SafeSpecificG)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.SafeHeightH)
         Me.Controls.Add(Me.Label6)
@@ -374,7 +374,7 @@ Partial Class Form1
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.SpecjficG)
+        Me.Controls.Add(Me.SpecificG)
         Me.Controls.Add(Me.Label31)
         Me.Controls.Add(Me.HeightH)
         Me.Controls.Add(Me.Label10)
@@ -399,7 +399,7 @@ Partial Class Form1
     Friend WithEvents Label4 As Label
     Friend WithEvents Label10 As Label
     Friend WithEvents HeightH As TextBox
-    Friend WithEvents SpecjficG As TextBox
+    Friend WithEvents SpecificG As TextBox
     Friend WithEvents Label31 As Label
     Friend WithEvents Button4 As Button
     Friend WithEvents Label2 As Label
@@ -407,7 +407,7 @@ Partial Class Form1
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents Label36 As Label
     Friend WithEvents CheckedListBox2 As CheckedListBox
-    Friend WithEvents SafeSpecjficG As TextBox
+    Friend WithEvents SafeSpecificG As TextBox
     Friend WithEvents Label5 As Label
     Friend WithEvents SafeHeightH As TextBox
     Friend WithEvents Label6 As Label

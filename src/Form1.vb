@@ -22,19 +22,19 @@ Public Class Form1
             Next i
 
             ' These controls are only shown here and are hidden again only by Button2_Click_1.
-            ' HeightH and SpecjficG sit at almost the same spot, so if both items are checked they
+            ' HeightH and SpecificG sit at almost the same spot, so if both items are checked they
             ' overlap.
             If S2 = "Ciylinder Height" Then
                 S1 = "浮體高度"
                 Label10.Visible = True
                 HeightH.Visible = True
                 Label5.Visible = True
-                SafeSpecjficG.Visible = True
+                SafeSpecificG.Visible = True
             End If
             If S2 = "Ciylinder Specific Gravity" Then
                 S1 = "浮體比重"
                 Label31.Visible = True
-                SpecjficG.Visible = True
+                SpecificG.Visible = True
                 Label6.Visible = True
                 SafeHeightH.Visible = True
             End If
@@ -130,18 +130,18 @@ Public Class Form1
         Label10.Visible = False
         HeightH.Visible = False
         Label5.Visible = False
-        SafeSpecjficG.Visible = False
+        SafeSpecificG.Visible = False
         Label31.Visible = False
-        SpecjficG.Visible = False
+        SpecificG.Visible = False
         Label6.Visible = False
         SafeHeightH.Visible = False
         HeightH.Text = ""
-        SpecjficG.Text = ""
-        SafeSpecjficG.Text = ""
+        SpecificG.Text = ""
+        SafeSpecificG.Text = ""
         SafeHeightH.Text = ""
         ' After a reset these boxes hold a single space, so 計算 reports invalid input until the
         ' user types a new value.
-        SpecjficG.Text = " "
+        SpecificG.Text = " "
         Radius.Text = " "
         RectangleL.Text = " "
         RectangleW.Text = " "
@@ -192,7 +192,7 @@ Public Class Form1
             If S3 = "Ciylinder Specific Gravity" Then
                 ' Double.Parse follows the current culture. It throws FormatException on empty or
                 ' non-numeric text, which the Catch below reports.
-                G = Double.Parse(SpecjficG.Text)
+                G = Double.Parse(SpecificG.Text)
 
 
                 If S2 = "Circle" Then
@@ -255,7 +255,7 @@ Public Class Form1
                 ' every G satisfies the condition, and the result is NaN.
                 G = (1 + Math.Sqrt(1 - (8 * I0 / (HH * HH * A)))) / 2
 
-                SafeSpecjficG.Text = G.ToString("f2")
+                SafeSpecificG.Text = G.ToString("f2")
             End If
         Catch ex As FormatException
             MessageBox.Show("輸入錯誤 : 請輸入數值")
@@ -291,7 +291,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub SpecjficG_TextChanged(sender As Object, e As EventArgs) Handles SpecjficG.TextChanged
+    Private Sub SpecificG_TextChanged(sender As Object, e As EventArgs) Handles SpecificG.TextChanged
 
     End Sub
 End Class

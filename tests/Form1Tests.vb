@@ -58,7 +58,7 @@ Public Class Form1Tests
         form.EllipseS.Text = across
         form.RectangleW.Text = across
         form.HeightH.Text = known
-        form.SpecjficG.Text = known
+        form.SpecificG.Text = known
         form.Button4.PerformClick()
         Return form
     End Function
@@ -87,13 +87,13 @@ Public Class Form1Tests
 
         form = Shown()
         Assert.Equal("選定 : 浮體高度", CheckRow(form.CheckedListBox2, 0))
-        Assert.True(form.HeightH.Visible AndAlso form.Label10.Visible AndAlso form.SafeSpecjficG.Visible AndAlso form.Label5.Visible)
-        Assert.False(form.SpecjficG.Visible OrElse form.SafeHeightH.Visible)
+        Assert.True(form.HeightH.Visible AndAlso form.Label10.Visible AndAlso form.SafeSpecificG.Visible AndAlso form.Label5.Visible)
+        Assert.False(form.SpecificG.Visible OrElse form.SafeHeightH.Visible)
 
         form = Shown()
         Assert.Equal("選定 : 浮體比重", CheckRow(form.CheckedListBox2, 1))
-        Assert.True(form.SpecjficG.Visible AndAlso form.Label31.Visible AndAlso form.SafeHeightH.Visible AndAlso form.Label6.Visible)
-        Assert.False(form.HeightH.Visible OrElse form.SafeSpecjficG.Visible)
+        Assert.True(form.SpecificG.Visible AndAlso form.Label31.Visible AndAlso form.SafeHeightH.Visible AndAlso form.Label6.Visible)
+        Assert.False(form.HeightH.Visible OrElse form.SafeSpecificG.Visible)
     End Sub
 
     <Fact>
@@ -119,7 +119,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub HeightGivesLeastStableSpecificGravity()
         Dim form = Compute(0, 0, "1", "", "2")
-        Assert.Equal("0.85", form.SafeSpecjficG.Text)
+        Assert.Equal("0.85", form.SafeSpecificG.Text)
     End Sub
 
     <Fact>
@@ -127,9 +127,9 @@ Public Class Form1Tests
         Dim form = Compute(0, 1, "1", "", "0.5")
         form.Button2.PerformClick()
         Assert.Equal(0, form.CheckedListBox1.CheckedItems.Count + form.CheckedListBox2.CheckedItems.Count)
-        Assert.False(form.Radius.Visible OrElse form.Label8.Visible OrElse form.SpecjficG.Visible OrElse form.Label31.Visible OrElse form.SafeHeightH.Visible OrElse form.Label6.Visible)
+        Assert.False(form.Radius.Visible OrElse form.Label8.Visible OrElse form.SpecificG.Visible OrElse form.Label31.Visible OrElse form.SafeHeightH.Visible OrElse form.Label6.Visible)
         Assert.Equal("", form.SafeHeightH.Text)
-        Assert.Equal(" ", form.SpecjficG.Text)
+        Assert.Equal(" ", form.SpecificG.Text)
         Assert.Equal(" ", form.Radius.Text)
     End Sub
 
@@ -142,7 +142,7 @@ Public Class Form1Tests
     <InlineData(2, 0, "4", "2", "2", "0.79")>
     Public Sub EllipseAndRectangleUseTheirOwnAreaAndMoment(shape As Integer, condition As Integer, length As String, across As String, known As String, expected As String)
         Dim form = Compute(shape, condition, length, across, known)
-        Assert.Equal(expected, If(condition = 1, form.SafeHeightH.Text, form.SafeSpecjficG.Text))
+        Assert.Equal(expected, If(condition = 1, form.SafeHeightH.Text, form.SafeSpecificG.Text))
     End Sub
 
     <Fact>
@@ -150,7 +150,7 @@ Public Class Form1Tests
         Dim form = Shown()
         CheckRow(form.CheckedListBox1, 0)
         CheckRow(form.CheckedListBox2, 1)
-        form.SpecjficG.Text = "0.5"
+        form.SpecificG.Text = "0.5"
         Assert.Equal("輸入錯誤 : 請輸入數值", MessageOf(Sub() form.Button4.PerformClick()))
         Assert.Equal("", form.SafeHeightH.Text)
     End Sub
