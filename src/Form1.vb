@@ -167,7 +167,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim Pi As Double = 3.141592653589793
         Dim i As Integer
         Dim S1 As String
         Dim S2 As String
@@ -197,16 +196,16 @@ Public Class Form1
 
                 If S2 = "Circle" Then
                     h = Double.Parse(Radius.Text)
-                    A = Pi * h * h
-                    I0 = Pi * h ^ 4 / 4
+                    A = Math.PI * h * h
+                    I0 = Math.PI * h ^ 4 / 4
                 End If
                 If S2 = "Ellipse" Then
                     B = Double.Parse(EllipseL.Text)
                     L = Double.Parse(EllipseS.Text)
-                    A = Pi * L * B
+                    A = Math.PI * L * B
                     ' The inputs are semi-axes, since the area is π·L·B. The cube is on the short
                     ' value, so the moment is about the long axis.
-                    I0 = Pi * B * L ^ 3 / 4
+                    I0 = Math.PI * B * L ^ 3 / 4
                 End If
                 If S2 = "Rectangle" Then
                     L = Double.Parse(RectangleL.Text)
@@ -233,14 +232,14 @@ Public Class Form1
 
                 If S2 = "Circle" Then
                     h = Double.Parse(Radius.Text)
-                    A = Pi * h * h
-                    I0 = Pi * h ^ 4 / 4
+                    A = Math.PI * h * h
+                    I0 = Math.PI * h ^ 4 / 4
                 End If
                 If S2 = "Ellipse" Then
                     B = Double.Parse(EllipseL.Text)
                     L = Double.Parse(EllipseS.Text)
-                    A = Pi * L * B
-                    I0 = Pi * B * L ^ 3 / 4
+                    A = Math.PI * L * B
+                    I0 = Math.PI * B * L ^ 3 / 4
                 End If
                 If S2 = "Rectangle" Then
                     L = Double.Parse(RectangleL.Text)
