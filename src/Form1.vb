@@ -171,7 +171,7 @@ Public Class Form1
         Dim S1 As String
         Dim S2 As String
         Dim S3 As String
-        Dim h, G, A, I0, B, L, HH As Double
+        Dim R, G, A, I0, B, L, HH As Double
         S1 = ""
         S2 = ""
         S3 = ""
@@ -195,9 +195,9 @@ Public Class Form1
 
 
                 If S2 = "Circle" Then
-                    h = Double.Parse(Radius.Text)
-                    A = Math.PI * h * h
-                    I0 = Math.PI * h ^ 4 / 4
+                    R = Double.Parse(Radius.Text)
+                    A = Math.PI * R * R
+                    I0 = Math.PI * R ^ 4 / 4
                 End If
                 If S2 = "Ellipse" Then
                     B = Double.Parse(EllipseL.Text)
@@ -231,9 +231,9 @@ Public Class Form1
 
 
                 If S2 = "Circle" Then
-                    h = Double.Parse(Radius.Text)
-                    A = Math.PI * h * h
-                    I0 = Math.PI * h ^ 4 / 4
+                    R = Double.Parse(Radius.Text)
+                    A = Math.PI * R * R
+                    I0 = Math.PI * R ^ 4 / 4
                 End If
                 If S2 = "Ellipse" Then
                     B = Double.Parse(EllipseL.Text)
