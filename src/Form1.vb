@@ -168,22 +168,18 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim i As Integer
-        Dim S1 As String
         Dim S2 As String
         Dim S3 As String
         Dim R, G, A, I0, B, L, HH As Double
-        S1 = ""
         S2 = ""
         S3 = ""
 
         ' Only the last checked item is kept. If no shape is checked, A and I0 stay 0, and the
         ' height result is NaN.
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1 '統計顯示
-            S1 = S1 & "選定:" & CheckedListBox1.CheckedItems(i).ToString & vbCrLf
             S2 = CheckedListBox1.CheckedItems(i).ToString
         Next i
         For i = 0 To CheckedListBox2.CheckedItems.Count - 1 '統計顯示
-            S1 = S1 & "選定:" & CheckedListBox2.CheckedItems(i).ToString & vbCrLf
             S3 = CheckedListBox2.CheckedItems(i).ToString
         Next i
 
@@ -211,7 +207,6 @@ Public Class Form1
                     L = Double.Parse(RectangleL.Text)
                     B = Double.Parse(RectangleW.Text)
                     A = L * B
-                    Dim C As Double = B / 2
                     ' The cube is on the width, so the width is the side that runs across the tipping
                     ' axis.
                     I0 = L * B ^ 3 / 12
@@ -245,7 +240,6 @@ Public Class Form1
                     L = Double.Parse(RectangleL.Text)
                     B = Double.Parse(RectangleW.Text)
                     A = L * B
-                    Dim C As Double = B / 2
                     I0 = L * B ^ 3 / 12
                 End If
 
